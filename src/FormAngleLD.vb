@@ -34,6 +34,17 @@ Public Class FormAngleLD
         Dim TempWidthdiv As Integer
 
         Count = 0
+        For Each txtBox As TextBox In New TextBox() {txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight}
+            If txtBox.Text <> "" And Not IsNumeric(txtBox.Text) Then
+                If English = True Then
+                    MsgBox("Input is not a Numeric value.", , "Error!")
+                    Exit Sub
+                Else
+                    MsgBox("数値以外の値が入っています。", , "エラー！")
+                    Exit Sub
+                End If
+            End If
+        Next
         If txtBX.Text = "" Or txtBY.Text = "" Then
             If English = True Then
                 MsgBox("There is not Base cordinate.", , "Error!")
@@ -54,6 +65,14 @@ Public Class FormAngleLD
                     Exit Sub
                 Else
                     MsgBox("角度にマイナスの値か０が入っています。", , "エラー！")
+                    Exit Sub
+                End If
+            ElseIf Angle >= 90 Then
+                If English = True Then
+                    MsgBox("Angle is 90 or over.", , "Error!")
+                    Exit Sub
+                Else
+                    MsgBox("角度に９０以上の値が入っています。", , "エラー！")
                     Exit Sub
                 End If
             End If
@@ -154,6 +173,16 @@ Public Class FormAngleLD
             End Select
             '###########################################################
         Case 2
+            ' The side that was not entered is 0, so this compares the entered one.
+            If Width >= Length Or Height >= Length Then
+                If English = True Then
+                    MsgBox("Width or Height is Length or over.", , "Error!")
+                    Exit Sub
+                Else
+                    MsgBox("横か縦に長さ以上の値が入っています。", , "エラー！")
+                    Exit Sub
+                End If
+            End If
             '#### 横(Width)ありか聞く ########################
             '---------------------
             Select Case TempWidthdiv

@@ -46,6 +46,17 @@ Public Class FormAngleLU
 
         Dim i, j As Integer
 
+        For Each txtBox As TextBox In New TextBox() {txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight}
+            If txtBox.Text <> "" And Not IsNumeric(txtBox.Text) Then
+                If English Then
+                    MsgBox("Input is not a Numeric value.", MsgBoxStyle.OkOnly, "Error!")
+                Else
+                    MsgBox("数値以外の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                End If
+                Exit Sub
+            End If
+        Next
+
         If txtBX.Text = "" Or txtBY.Text = "" Then
             If English Then
                 MsgBox("There is not Base cordinate.", MsgBoxStyle.OkOnly, "Error!")
@@ -67,6 +78,13 @@ Public Class FormAngleLU
                     MsgBox("Angle is a Minus value or Zero.", MsgBoxStyle.OkOnly, "Error!")
                 Else
                     MsgBox("角度にマイナスの値か０が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                End If
+                Exit Sub
+            ElseIf (iAngle >= 90) Then
+                If English Then
+                    MsgBox("Angle is 90 or over.", MsgBoxStyle.OkOnly, "Error!")
+                Else
+                    MsgBox("角度に９０以上の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
                 End If
                 Exit Sub
             End If
@@ -159,6 +177,15 @@ Public Class FormAngleLU
                 End Select
                 '②長さがある場所ならば
             Case 2
+                ' The side that was not entered is 0, so this compares the entered one.
+                If (iWidth >= iLength Or iHeight >= iLength) Then
+                    If English Then
+                        MsgBox("Width or Height is Length or over.", MsgBoxStyle.OkOnly, "Error!")
+                    Else
+                        MsgBox("横か縦に長さ以上の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                    End If
+                    Exit Sub
+                End If
                 If (j = 3) Then
                     iRad = Math.Asin(iWidth / iLength)
                     iHeight = Math.Sqrt(iLength * iLength - iWidth * iWidth)

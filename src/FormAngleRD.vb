@@ -35,6 +35,17 @@ Public Class FormAngleRD
         Dim L1, L2 As Integer
 
         n = 0
+        For Each txtBox As TextBox In New TextBox() {txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight}
+            If txtBox.Text <> "" And Not IsNumeric(txtBox.Text) Then
+                If English = True Then
+                    MsgBox("Input is not a Numeric value.", MsgBoxStyle.OkOnly, "Error!")
+                    Exit Sub
+                Else
+                    MsgBox("数値以外の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                    Exit Sub
+                End If
+            End If
+        Next
         If txtBX.Text = "" Or txtBY.Text = "" Then
             If English = True Then
                 MsgBox("There is not Base cordinate.", MsgBoxStyle.OkOnly, "Error!")
@@ -56,6 +67,14 @@ Public Class FormAngleRD
                     Exit Sub
                 Else
                     MsgBox("角度にマイナスの値か０が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                    Exit Sub
+                End If
+            ElseIf a >= 90 Then
+                If English = True Then
+                    MsgBox("Angle is 90 or over.", MsgBoxStyle.OkOnly, "Error!")
+                    Exit Sub
+                Else
+                    MsgBox("角度に９０以上の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
                     Exit Sub
                 End If
             Else
@@ -149,6 +168,16 @@ Public Class FormAngleRD
                 txtWidth.Text = Format(W, "0.0000")
             End If
         ElseIf L1 = 2 Then
+            ' The side that was not entered is 0, so this compares the entered one.
+            If W >= L Or H >= L Then
+                If English = True Then
+                    MsgBox("Width or Height is Length or over.", MsgBoxStyle.OkOnly, "Error!")
+                    Exit Sub
+                Else
+                    MsgBox("横か縦に長さ以上の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                    Exit Sub
+                End If
+            End If
             If L2 = 3 Then
                 KG = Math.Asin(W / L)
                 H = Math.Sqrt((L * L) - (W * W))

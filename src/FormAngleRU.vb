@@ -49,6 +49,17 @@ Public Class FormAngleRU
 
         ix = 0
 
+        For Each txtBox As TextBox In New TextBox() {txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight}
+            If txtBox.Text <> "" And Not IsNumeric(txtBox.Text) Then
+                If English Then
+                    MsgBox("Input is not a Numeric value.", MsgBoxStyle.OkOnly, "Error!")
+                Else
+                    MsgBox("数値以外の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                End If
+                Exit Sub
+            End If
+        Next
+
         'データ取り込み 基準座標
         If txtBX.Text = "" Or txtBY.Text = "" Then
             If English Then
@@ -71,6 +82,13 @@ Public Class FormAngleRU
                     MsgBox("Angle is a Minus value or Zero.", MsgBoxStyle.OkOnly, "Error!")
                 Else
                     MsgBox("角度にマイナスの値か０が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                End If
+                Exit Sub
+            ElseIf csita >= 90 Then
+                If English Then
+                    MsgBox("Angle is 90 or over.", MsgBoxStyle.OkOnly, "Error!")
+                Else
+                    MsgBox("角度に９０以上の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
                 End If
                 Exit Sub
             End If
@@ -169,6 +187,15 @@ Public Class FormAngleRU
             End If
 
         ElseIf wa = 2 Then
+            ' The side that was not entered is 0, so this compares the entered one.
+            If wX >= wCC Or wY >= wCC Then
+                If English Then
+                    MsgBox("Width or Height is Length or over.", MsgBoxStyle.OkOnly, "Error!")
+                Else
+                    MsgBox("横か縦に長さ以上の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
+                End If
+                Exit Sub
+            End If
             If wb = 3 Then
                 csitax = Math.Asin(wX / wCC)
                 wY = Math.Sqrt(wCC * wCC - wX * wX)

@@ -98,7 +98,9 @@ Public Class FormTests
             New String() {"30", "", "0", "", "0"},
             New String() {"30", "", "", "-5", "0"},
             New String() {"30", "", "", "", "0"},
-            New String() {"30", "10", "5", "", "0"}}
+            New String() {"30", "10", "5", "", "0"},
+            New String() {"abc", "10", "", "", "0"},
+            New String() {"90", "", "", "5", "0"}}
         Using frm = Shown(name)
             For Each values In refused
                 Fill(frm, values)
