@@ -46,16 +46,7 @@ Public Class FormAngleLU
 
         Dim i, j As Integer
 
-        For Each txtBox As TextBox In New TextBox() {txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight}
-            If txtBox.Text <> "" And Not IsNumeric(txtBox.Text) Then
-                If English Then
-                    MsgBox("Input is not a Numeric value.", MsgBoxStyle.OkOnly, "Error!")
-                Else
-                    MsgBox("数値以外の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
-                End If
-                Exit Sub
-            End If
-        Next
+        If Not CheckNumeric(txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight) Then Exit Sub
 
         If txtBX.Text = "" Or txtBY.Text = "" Then
             If English Then

@@ -35,17 +35,7 @@ Public Class FormAngleRD
         Dim L1, L2 As Integer
 
         n = 0
-        For Each txtBox As TextBox In New TextBox() {txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight}
-            If txtBox.Text <> "" And Not IsNumeric(txtBox.Text) Then
-                If English = True Then
-                    MsgBox("Input is not a Numeric value.", MsgBoxStyle.OkOnly, "Error!")
-                    Exit Sub
-                Else
-                    MsgBox("数値以外の値が入っています。", MsgBoxStyle.OkOnly, "エラー！")
-                    Exit Sub
-                End If
-            End If
-        Next
+        If Not CheckNumeric(txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight) Then Exit Sub
         If txtBX.Text = "" Or txtBY.Text = "" Then
             If English = True Then
                 MsgBox("There is not Base cordinate.", MsgBoxStyle.OkOnly, "Error!")
