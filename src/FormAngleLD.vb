@@ -23,15 +23,15 @@ Public Class FormAngleLD
     End Sub
 
     ''' <summary>
-    ''' Each non-empty field adds its code to Flag in a fixed order: angle 1, length 2, width 3,
-    ''' height 4. So with exactly two inputs, Flag(1) always holds the smaller code and Flag(2) the
-    ''' larger.
+    ''' Each non-empty field adds its code to Kinds in a fixed order: angle 1, length 2, width 3,
+    ''' height 4. So with exactly two inputs, Kinds(1) always holds the smaller code and Kinds(2)
+    ''' the larger.
     ''' </summary>
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         Dim Angle, BX, BY, Length, Width, Height, CalcX, CalcY, RAngle As Double
-        Dim Flag(4) As Integer
-        Dim Value2, Count As Integer
-        Dim TempWidthdiv As Integer
+        Dim Kinds(4) As Integer
+        Dim FirstKind, Count As Integer
+        Dim SecondKind As Integer
 
         Count = 0
         If Not CheckNumeric(txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight) Then Exit Sub
@@ -67,9 +67,9 @@ Public Class FormAngleLD
                 End If
             End If
             ' Count can reach 4 here. Only exactly two inputs pass the check below, so only
-            ' Flag(1) and Flag(2) are ever read.
+            ' Kinds(1) and Kinds(2) are ever read.
             Count = Count + 1
-            Flag(Count) = 1
+            Kinds(Count) = 1
         End If
         '-------------------------------
         If txtLength.Text <> "" Then
@@ -84,7 +84,7 @@ Public Class FormAngleLD
                 End If
             End If
             Count = Count + 1
-            Flag(Count) = 2
+            Kinds(Count) = 2
         End If
         '-------------------------------
         If txtWidth.Text <> "" Then
@@ -99,7 +99,7 @@ Public Class FormAngleLD
                 End If
             End If
             Count = Count + 1
-            Flag(Count) = 3
+            Kinds(Count) = 3
         End If
         '-------------------------------
         If txtHeight.Text <> "" Then
@@ -114,7 +114,7 @@ Public Class FormAngleLD
                 End If
             End If
             Count = Count + 1
-            Flag(Count) = 4
+            Kinds(Count) = 4
         End If
         '-------------------------------
         If Count <> 2 Then
@@ -127,19 +127,19 @@ Public Class FormAngleLD
             End If
         End If
         '-------------------------------
-        Value2 = Flag(1)
-        ' This is the second input's code and is always greater than Value2. The inner Case Else
-        ' therefore means height, and the outer Case Else means width with height.
-        TempWidthdiv = Flag(2)
+        FirstKind = Kinds(1)
+        ' This is the second input's code and is always greater than FirstKind. The inner Case
+        ' Else therefore means height, and the outer Case Else means width with height.
+        SecondKind = Kinds(2)
         '-------------------
-        Select Case Value2
+        Select Case FirstKind
         '-------------------
         Case 1
             ' This converts degrees to radians, e.g. 30° becomes 0.5236.
             RAngle = Angle * Math.PI / 180
             '#### 横(Width)ありか聞く ########################
             '---------------------
-            Select Case TempWidthdiv
+            Select Case SecondKind
             '---------------------
             Case 2
                 ' The angle is measured from the vertical leg. For example, length 10 at 30° gives
@@ -175,7 +175,7 @@ Public Class FormAngleLD
             End If
             '#### 横(Width)ありか聞く ########################
             '---------------------
-            Select Case TempWidthdiv
+            Select Case SecondKind
             '---------------------
             Case 3
                 RAngle = Math.Asin(Width / Length)
@@ -196,9 +196,9 @@ Public Class FormAngleLD
             txtLength.Text = Format(Length, "0.0000")
         End Select
         '-------------------------------------------------------------------------
-        If Value2 > 1 Then
-            ' A Value2 above 1 means the angle was not entered, so it is derived here and written
-            ' back in degrees.
+        If FirstKind > 1 Then
+            ' A FirstKind above 1 means the angle was not entered, so it is derived here and
+            ' written back in degrees.
             Angle = RAngle * 180 / Math.PI
             txtAngle.Text = Format(Angle, "0.0000")
         End If

@@ -37,14 +37,14 @@ Public Class FormAngleLU
         Dim iBaseX As Double        '基準座標X
         Dim iBaseY As Double        '基準座標Y
         Dim iRad As Double          'ラジアン（弧度法）
-        ' Counts the filled fields; tmp(1) and tmp(2) take the codes of the first two, and index 0
-        ' is never used.
-        Dim Button As Integer = 0   '入力ボックス数ー
-        Dim tmp(4) As Integer       '入力ボックス数分の配列
+        ' Counts the filled fields; Kinds(1) and Kinds(2) take the codes of the first two, and
+        ' index 0 is never used.
+        Dim Count As Integer = 0    '入力ボックス数ー
+        Dim Kinds(4) As Integer     '入力ボックス数分の配列
 
 
 
-        Dim i, j As Integer
+        Dim FirstKind, SecondKind As Integer
 
         If Not CheckNumeric(txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight) Then Exit Sub
 
@@ -80,8 +80,8 @@ Public Class FormAngleLU
                 Exit Sub
             End If
             'データがある場所が角度場所ならば
-            Button = Button + 1
-            tmp(Button) = 1
+            Count = Count + 1
+            Kinds(Count) = 1
         End If
         If (txtLength.Text <> "") Then
             iLength = txtLength.Text
@@ -93,8 +93,8 @@ Public Class FormAngleLU
                 End If
                 Exit Sub
             End If
-            Button = Button + 1
-            tmp(Button) = 2
+            Count = Count + 1
+            Kinds(Count) = 2
         End If
         If (txtWidth.Text <> "") Then
             iWidth = txtWidth.Text
@@ -106,8 +106,8 @@ Public Class FormAngleLU
                 End If
                 Exit Sub
             End If
-            Button = Button + 1
-            tmp(Button) = 3
+            Count = Count + 1
+            Kinds(Count) = 3
         End If
         If (txtHeight.Text <> "") Then
             iHeight = txtHeight.Text
@@ -119,12 +119,12 @@ Public Class FormAngleLU
                 End If
                 Exit Sub
             End If
-            Button = Button + 1
-            tmp(Button) = 4
+            Count = Count + 1
+            Kinds(Count) = 4
         End If
         '
         '必ず２ヶ所にのみ数値を入れる
-        If Button <> 2 Then
+        If Count <> 2 Then
             If English = True Then
                 MsgBox("Only 2 data is accessible.", MsgBoxStyle.OkOnly, "Error!")
             Else
@@ -133,19 +133,20 @@ Public Class FormAngleLU
             Exit Sub
         End If
 
-        ' Fields are checked in the fixed order angle(1), length(2), width(3), height(4), so i is
-        ' always smaller than j, and i = 3 can only pair with j = 4.
-        i = tmp(1)
-        j = tmp(2)
+        ' Fields are checked in the fixed order angle(1), length(2), width(3), height(4), so
+        ' FirstKind is always smaller than SecondKind, and FirstKind = 3 can only pair with
+        ' SecondKind = 4.
+        FirstKind = Kinds(1)
+        SecondKind = Kinds(2)
 
-        Select Case i
+        Select Case FirstKind
             '①角度がある場所ならば
             Case 1
                 ' The angle is measured from the vertical side, so width is the opposite side and
                 ' height the adjacent one. E.g. length 10 at 30° gives width 5.0000 and height
                 ' 8.6603.
                 iRad = iAngle * Math.PI / 180
-                Select Case j
+                Select Case SecondKind
                     '長さがある場所ならば
                     Case 2
                         iWidth = iLength * Math.Sin(iRad)
@@ -158,7 +159,7 @@ Public Class FormAngleLU
                         iHeight = iWidth / Math.Tan(iRad)
                         txtLength.Text = Format(iLength, "0.0000")
                         txtHeight.Text = Format(iHeight, "0.0000")
-                    ' Only j = 4, the height, is left here.
+                    ' Only SecondKind = 4, the height, is left here.
                     Case Else
                         '長さ
                         iLength = iHeight / Math.Cos(iRad)
@@ -177,7 +178,7 @@ Public Class FormAngleLU
                     End If
                     Exit Sub
                 End If
-                If (j = 3) Then
+                If (SecondKind = 3) Then
                     iRad = Math.Asin(iWidth / iLength)
                     iHeight = Math.Sqrt(iLength * iLength - iWidth * iWidth)
                     txtHeight.Text = Format(iHeight, "0.0000")
@@ -196,7 +197,7 @@ Public Class FormAngleLU
         End Select
 
         '①角度が入っている場所でないならば
-        If i > 1 Then
+        If FirstKind > 1 Then
             iAngle = iRad * 180 / Math.PI
             txtAngle.Text = Format(iAngle, "0.0000")
         End If

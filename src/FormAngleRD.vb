@@ -30,9 +30,9 @@ Public Class FormAngleRD
 
         ' Slots 1 and 2 hold the codes of the given fields: 1 angle, 2 length, 3 width, 4 height.
         ' Slot 0 is never used.
-        Dim aryA(4) As Integer
-        Dim C, B As Double
-        Dim L1, L2 As Integer
+        Dim Kinds(4) As Integer
+        Dim BY, BX As Double
+        Dim FirstKind, SecondKind As Integer
 
         n = 0
         If Not CheckNumeric(txtBX, txtBY, txtAngle, txtLength, txtWidth, txtHeight) Then Exit Sub
@@ -45,8 +45,8 @@ Public Class FormAngleRD
                 Exit Sub
             End If
         Else
-            B = CDbl(txtBX.Text)
-            C = CDbl(txtBY.Text)
+            BX = CDbl(txtBX.Text)
+            BY = CDbl(txtBY.Text)
         End If
 
         If txtAngle.Text <> "" Then
@@ -68,10 +68,10 @@ Public Class FormAngleRD
                     Exit Sub
                 End If
             Else
-                ' Fields are checked in code order, so aryA(1) always holds the smaller code. The
-                ' branches below rely on L1 < L2.
+                ' Fields are checked in code order, so Kinds(1) always holds the smaller code. The
+                ' branches below rely on FirstKind < SecondKind.
                 n = n + 1
-                aryA(n) = 1
+                Kinds(n) = 1
             End If
         End If
 
@@ -87,10 +87,10 @@ Public Class FormAngleRD
                 End If
             Else
                 n = n + 1
-                aryA(n) = 2
+                Kinds(n) = 2
             End If
         End If
-        Dim KG, W As Double
+        Dim Rad, W As Double
         If txtWidth.Text <> "" Then
             W = CDbl(txtWidth.Text)
             If W <= 0 Then
@@ -103,7 +103,7 @@ Public Class FormAngleRD
                 End If
             Else
                 n = n + 1
-                aryA(n) = 3
+                Kinds(n) = 3
             End If
         End If
         If txtHeight.Text <> "" Then
@@ -118,7 +118,7 @@ Public Class FormAngleRD
                 End If
             Else
                 n = n + 1
-                aryA(n) = 4
+                Kinds(n) = 4
             End If
         End If
 
@@ -134,30 +134,30 @@ Public Class FormAngleRD
             End If
         End If
 
-        L1 = aryA(1)
-        L2 = aryA(2)
+        FirstKind = Kinds(1)
+        SecondKind = Kinds(2)
 
-        If L1 = 1 Then
+        If FirstKind = 1 Then
             ' The angle is measured from the vertical side, so width uses Sin and height uses Cos.
             ' Example: 30 degrees and length 10 give width 5.0000 and height 8.6603.
-            KG = a * Math.PI / 180
-            If L2 = 2 Then
-                W = L * Math.Sin(KG)
-                H = L * Math.Cos(KG)
+            Rad = a * Math.PI / 180
+            If SecondKind = 2 Then
+                W = L * Math.Sin(Rad)
+                H = L * Math.Cos(Rad)
                 txtWidth.Text = Format(W, "0.0000")
                 txtHeight.Text = Format(H, "0.0000")
-            ElseIf L2 = 3 Then
-                L = W / Math.Sin(KG)
-                H = W / Math.Tan(KG)
+            ElseIf SecondKind = 3 Then
+                L = W / Math.Sin(Rad)
+                H = W / Math.Tan(Rad)
                 txtLength.Text = Format(L, "0.0000")
                 txtHeight.Text = Format(H, "0.0000")
             Else
-                L = H / Math.Cos(KG)
-                W = H * Math.Tan(KG)
+                L = H / Math.Cos(Rad)
+                W = H * Math.Tan(Rad)
                 txtLength.Text = Format(L, "0.0000")
                 txtWidth.Text = Format(W, "0.0000")
             End If
-        ElseIf L1 = 2 Then
+        ElseIf FirstKind = 2 Then
             ' The side that was not entered is 0, so this compares the entered one.
             If W >= L Or H >= L Then
                 If English = True Then
@@ -168,24 +168,25 @@ Public Class FormAngleRD
                     Exit Sub
                 End If
             End If
-            If L2 = 3 Then
-                KG = Math.Asin(W / L)
+            If SecondKind = 3 Then
+                Rad = Math.Asin(W / L)
                 H = Math.Sqrt((L * L) - (W * W))
                 txtHeight.Text = Format(H, "0.0000")
             Else
-                KG = Math.Acos(H / L)
+                Rad = Math.Acos(H / L)
                 W = Math.Sqrt((L * L) - (H * H))
                 txtWidth.Text = Format(W, "0.0000")
             End If
         Else
-            ' Reaching here means L1 is 3, so L2 must be 4: width and height were given.
-            KG = Math.Atan(W / H)
+            ' Reaching here means FirstKind is 3, so SecondKind must be 4: width and height were
+            ' given.
+            Rad = Math.Atan(W / H)
             L = Math.Sqrt((W * W) + (H * H))
             txtLength.Text = Format(L, "0.0000")
         End If
         ' The angle is converted back from radians and filled in only when it was not entered.
-        If L1 > 1 Then
-            a = KG * 180 / Math.PI
+        If FirstKind > 1 Then
+            a = Rad * 180 / Math.PI
             txtAngle.Text = Format(a, "0.0000")
         End If
 
@@ -195,8 +196,8 @@ Public Class FormAngleRD
         ' The end point lies right of and below the base, so width is added to X and height is
         ' subtracted from Y. Example: base (100, 50), width 5 and height 8.6603 give (105.0000,
         ' 41.3397).
-        D1 = B + W
-        D2 = C - H
+        D1 = BX + W
+        D2 = BY - H
         txtX.Text = Format(D1, "0.0000")
         txtY.Text = Format(D2, "0.0000")
     End Sub

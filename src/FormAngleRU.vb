@@ -36,12 +36,13 @@ Public Class FormAngleRU
     End Sub
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        Dim csita, csitax, csitay, wX, wY, wCX, wCY As Double
+        Dim csita, csitaRad, csitay, wX, wY, wCX, wCY As Double
         ' Kinds are stored at indexes 1 and 2 in the fixed order angle(1), length(2), width(3),
-        ' height(4), so wa is always less than wb; the branches below rely on that order.
-        Dim wData(4) As Integer
-        Dim wa, wb As Integer
-        Dim wCC As Double
+        ' height(4), so wFirstKind is always less than wSecondKind; the branches below rely on
+        ' that order.
+        Dim wKinds(4) As Integer
+        Dim wFirstKind, wSecondKind As Integer
+        Dim wLength As Double
         Dim ix As Integer
         Dim iy As Integer
 
@@ -84,14 +85,14 @@ Public Class FormAngleRU
                 Exit Sub
             End If
             ix = ix + 1
-            wData(ix) = 1
+            wKinds(ix) = 1
         End If
 
         'データ取り込み 長さ
 
         If txtLength.Text <> "" Then
-            wCC = CDbl(txtLength.Text)
-            If wCC <= 0 Then
+            wLength = CDbl(txtLength.Text)
+            If wLength <= 0 Then
                 If English Then
                     MsgBox("Length is a Minus value or Zero.", MsgBoxStyle.OkOnly, "Error!")
                 Else
@@ -100,7 +101,7 @@ Public Class FormAngleRU
                 Exit Sub
             End If
             ix = ix + 1
-            wData(ix) = 2
+            wKinds(ix) = 2
         End If
 
         'データ取り込み 横
@@ -116,7 +117,7 @@ Public Class FormAngleRU
                 Exit Sub
             End If
             ix = ix + 1
-            wData(ix) = 3
+            wKinds(ix) = 3
         End If
 
         'データ取り込み 高さ
@@ -132,7 +133,7 @@ Public Class FormAngleRU
                 Exit Sub
             End If
             ix = ix + 1
-            wData(ix) = 4
+            wKinds(ix) = 4
         End If
 
         'データは２ヶ所かどうかをチェック
@@ -148,38 +149,38 @@ Public Class FormAngleRU
 
         '2ヶ所のデータの種類を知る
 
-        wa = wData(1)
-        wb = wData(2)
+        wFirstKind = wKinds(1)
+        wSecondKind = wKinds(2)
 
         '答えを求める
 
-        If wa = 1 Then
+        If wFirstKind = 1 Then
             ' Degrees to radians for Math.Sin, Cos and Tan.
-            csitax = csita * 3.141592653589793 / 180
+            csitaRad = csita * 3.141592653589793 / 180
 
-            If wb = 2 Then
+            If wSecondKind = 2 Then
                 '長さはあるので横を求める
-                wX = wCC * Math.Sin(csitax)
+                wX = wLength * Math.Sin(csitaRad)
                 ' The angle is measured from the height side: angle 30 and length 10 give width
                 ' 5.0000 and height 8.6603.
-                wY = wCC * Math.Cos(csitax)
+                wY = wLength * Math.Cos(csitaRad)
                 txtWidth.Text = Format(wX, "0.0000")
                 txtHeight.Text = Format(wY, "0.0000")
-            ElseIf wb = 3 Then
-                wCC = wX / Math.Sin(csitax)
-                wY = wX / Math.Tan(csitax)
-                txtLength.Text = Format(wCC, "0.0000")
+            ElseIf wSecondKind = 3 Then
+                wLength = wX / Math.Sin(csitaRad)
+                wY = wX / Math.Tan(csitaRad)
+                txtLength.Text = Format(wLength, "0.0000")
                 txtHeight.Text = Format(wY, "0.0000")
             Else
-                wCC = wY / Math.Cos(csitax)
-                wX = wY * Math.Tan(csitax)
-                txtLength.Text = Format(wCC, "0.0000")
+                wLength = wY / Math.Cos(csitaRad)
+                wX = wY * Math.Tan(csitaRad)
+                txtLength.Text = Format(wLength, "0.0000")
                 txtWidth.Text = Format(wX, "0.0000")
             End If
 
-        ElseIf wa = 2 Then
+        ElseIf wFirstKind = 2 Then
             ' The side that was not entered is 0, so this compares the entered one.
-            If wX >= wCC Or wY >= wCC Then
+            If wX >= wLength Or wY >= wLength Then
                 If English Then
                     MsgBox("Width or Height is Length or over.", MsgBoxStyle.OkOnly, "Error!")
                 Else
@@ -187,26 +188,26 @@ Public Class FormAngleRU
                 End If
                 Exit Sub
             End If
-            If wb = 3 Then
-                csitax = Math.Asin(wX / wCC)
-                wY = Math.Sqrt(wCC * wCC - wX * wX)
+            If wSecondKind = 3 Then
+                csitaRad = Math.Asin(wX / wLength)
+                wY = Math.Sqrt(wLength * wLength - wX * wX)
                 txtHeight.Text = Format(wY, "0.0000")
             Else
-                csitax = Math.Acos(wY / wCC)
-                wX = Math.Sqrt(wCC * wCC - wY * wY)
+                csitaRad = Math.Acos(wY / wLength)
+                wX = Math.Sqrt(wLength * wLength - wY * wY)
                 txtWidth.Text = Format(wX, "0.0000")
             End If
         Else
             ' Both sides are positive here, so the angle falls between 0 and 90 degrees: width 3
             ' and height 4 give length 5.0000 and angle 36.8699.
-            csitax = Math.Atan(wX / wY)
-            wCC = Math.Sqrt(wX * wX + wY * wY)
-            txtLength.Text = Format(wCC, "0.0000")
+            csitaRad = Math.Atan(wX / wY)
+            wLength = Math.Sqrt(wX * wX + wY * wY)
+            txtLength.Text = Format(wLength, "0.0000")
         End If
 
-        ' When the angle was typed in (wa = 1), its text is left as entered.
-        If wa > 1 Then
-            csita = csitax * 180 / 3.141592653589793
+        ' When the angle was typed in (wFirstKind = 1), its text is left as entered.
+        If wFirstKind > 1 Then
+            csita = csitaRad * 180 / 3.141592653589793
             txtAngle.Text = Format(csita, "0.0000")
         End If
 
