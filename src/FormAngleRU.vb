@@ -36,7 +36,7 @@ Public Class FormAngleRU
     End Sub
 
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        Dim csita, csitaRad, csitay, wX, wY, wCX, wCY As Double
+        Dim csita, csitaRad, wX, wY, wCX, wCY As Double
         ' Kinds are stored at indexes 1 and 2 in the fixed order angle(1), length(2), width(3),
         ' height(4), so wFirstKind is always less than wSecondKind; the branches below rely on
         ' that order.
@@ -44,7 +44,6 @@ Public Class FormAngleRU
         Dim wFirstKind, wSecondKind As Integer
         Dim wLength As Double
         Dim ix As Integer
-        Dim iy As Integer
 
         'データの空白チェック
 
@@ -156,7 +155,7 @@ Public Class FormAngleRU
 
         If wFirstKind = 1 Then
             ' Degrees to radians for Math.Sin, Cos and Tan.
-            csitaRad = csita * 3.141592653589793 / 180
+            csitaRad = csita * Math.PI / 180
 
             If wSecondKind = 2 Then
                 '長さはあるので横を求める
@@ -207,7 +206,7 @@ Public Class FormAngleRU
 
         ' When the angle was typed in (wFirstKind = 1), its text is left as entered.
         If wFirstKind > 1 Then
-            csita = csitaRad * 180 / 3.141592653589793
+            csita = csitaRad * 180 / Math.PI
             txtAngle.Text = Format(csita, "0.0000")
         End If
 
