@@ -28,7 +28,7 @@ Public Class FormAngleLD
     ''' the larger.
     ''' </summary>
     Private Sub btnCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalc.Click
-        Dim Angle, BX, BY, Length, Width, Height, CalcX, CalcY, RAngle As Double
+        Dim Angle, BX, BY, Length, Width, Height, RAngle As Double
         Dim Kinds(4) As Integer
         Dim FirstKind, Count As Integer
         Dim SecondKind As Integer
@@ -203,10 +203,8 @@ Public Class FormAngleLD
             txtAngle.Text = Format(Angle, "0.0000")
         End If
         '-------------------------------------------------------------------------
-        CalcX = BX - Width
-        CalcY = BY - Height
-        txtX.Text = Format(CalcX, "0.0000")
-        txtY.Text = Format(CalcY, "0.0000")
+        txtX.Text = Format(BX - Width, "0.0000")
+        txtY.Text = Format(BY - Height, "0.0000")
     End Sub
 
     ''' <summary>

@@ -205,17 +205,12 @@ Public Class FormAngleLU
 
         '基準座標を元にして、計算座標（グラフ上は縦）を出す
 
-        Dim Answer, Answer2 As Double
-
 
         ' The end point lies left of and above the datum, so width is subtracted from X and height
         ' added to Y. E.g. datum (100, 50) with width 5 and height 8.6603 gives (95.0000,
         ' 58.6603).
-        Answer = iBaseX - iWidth
-        Answer2 = iBaseY + iHeight
-
-        txtX.Text = Format(Answer, "0.0000")
-        txtY.Text = Format(Answer2, "0.0000")
+        txtX.Text = Format(iBaseX - iWidth, "0.0000")
+        txtY.Text = Format(iBaseY + iHeight, "0.0000")
 
     End Sub
 

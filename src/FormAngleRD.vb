@@ -191,15 +191,11 @@ Public Class FormAngleRD
         End If
 
 
-        Dim D1, D2 As Double
-
         ' The end point lies right of and below the base, so width is added to X and height is
         ' subtracted from Y. Example: base (100, 50), width 5 and height 8.6603 give (105.0000,
         ' 41.3397).
-        D1 = BX + W
-        D2 = BY - H
-        txtX.Text = Format(D1, "0.0000")
-        txtY.Text = Format(D2, "0.0000")
+        txtX.Text = Format(BX + W, "0.0000")
+        txtY.Text = Format(BY - H, "0.0000")
     End Sub
 
     Private Sub FormAngleRD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

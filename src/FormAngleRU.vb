@@ -222,7 +222,7 @@ Public Class FormAngleRU
 
     Private Sub FormAngleRU_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If English Then
-            Me.Text = "ANGLE CALCULATION" & "   " & "RIGHT UP"
+            Me.Text = "ANGLE CALCULATION   RIGHT UP"
             Label1.Text = "Input 2 area of light blue color."
             Label2.Text = "Datum coordinate"
             Label5.Text = "If input Datum coordinate, get Result. "
