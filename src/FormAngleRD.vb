@@ -123,8 +123,7 @@ Public Class FormAngleRD
         End If
 
         ' Exactly two fields must be filled. One, three or four are rejected.
-        If n = 2 Then
-        Else
+        If n <> 2 Then
             If English = True Then
                 MsgBox("Only 2 data is accessible.", MsgBoxStyle.OkOnly, "Error!")
                 Exit Sub
